@@ -1,0 +1,31 @@
+Public Class Form1
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim sURL = "http://service.norvanex.org:8009/sys_port/gateway/?id=" & Trim(uid.Text) & "&pwd=" & Trim(pwd.Text) & "&to=" & Trim(mob.Text) & "&content=" & msg.Text & "&time="
+        Dim retjson, oHttp
+
+        oHttp = CreateObject("MSXML2.XMLHTTP")
+
+        oHttp.Open("get", sURL, False)
+        oHttp.send()
+
+        retjson = oHttp.responseText
+
+        backinfo.Text = retjson
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim sURL = "http://service.norvanex.org/webservice/public/remoney.asp?uid=" & Trim(uid.Text) & "&pwd=" & Trim(pwd.Text)
+
+        Dim retjson, oHttp
+
+        oHttp = CreateObject("MSXML2.XMLHTTP")
+
+        oHttp.Open("get", sURL, False)
+        oHttp.send()
+
+        retjson = oHttp.responseText
+
+        txtUserInfo.Text = retjson
+    End Sub
+End Class
