@@ -31,7 +31,7 @@ Public Module Gateway
     Private Function Answer(ByVal path As String, ByVal query As System.Collections.Specialized.NameValueCollection) As Object
         Select Case path
             Case "/sys_port/gateway/"
-                If query("id") <> Account OrElse query("pwd") <> Password Then Return Refusal(1, "wrong account or password")
+                If Not Known(query("id"), query("pwd")) Then Return Refusal(1, "wrong account or password")
                 Dim numbers = (From number In Split(query("to"), ",") Where Trim(number) <> "" Select Trim(number)).ToArray()
                 Dim content = query("content")
                 If numbers.Length = 0 Then Return Refusal(2, "no numbers")
@@ -44,10 +44,14 @@ Public Module Gateway
                 Next
                 Return New With {.code = 0, .sent = numbers, .balance = balance}
             Case "/webservice/public/remoney.asp"
-                If query("uid") <> Account OrElse query("pwd") <> Password Then Return Refusal(1, "wrong account or password")
+                If Not Known(query("uid"), query("pwd")) Then Return Refusal(1, "wrong account or password")
                 Return New With {.code = 0, .uid = Account, .balance = balance}
         End Select
         Return Refusal(9, "no such service")
+    End Function
+
+    Private Function Known(ByVal id As String, ByVal pwd As String) As Boolean
+        Return id = Account AndAlso pwd = Password
     End Function
 
     Private Function Refusal(ByVal code As Integer, ByVal message As String) As Object
