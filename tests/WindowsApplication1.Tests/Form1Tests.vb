@@ -59,7 +59,7 @@ Public Class Form1Tests
     Public Sub BalanceDropsByWhatASendCost()
         Using form = Shown()
             Dim before = Balance(form)
-            Send(form, "13800000003, ,13800000004", New String("b"c, 141))
+            Send(form, "13800000003, ,13800000004", "Q&A " & New String("b"c, 137))
             Assert.Equal(before - 6, Balance(form))
         End Using
     End Sub
